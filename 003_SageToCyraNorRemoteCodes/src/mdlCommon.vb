@@ -153,6 +153,21 @@ Module mdlCommon
         End If
     End Function
 
+    ''' <summary>
+    ''' Returns the description of a code in the recruiting database's code table, e.g.
+    ''' FD("TRM", "ST", conCR) gives the text stored for status TRM. An unknown code gives "".
+    ''' </summary>
+    Friend Function FD(ByVal WhichCode As String, ByVal WhichTable As String, ByVal conCR As SqlConnection) As String
+        Dim RetVal As String = ""
+        Dim sqlCommand As New SqlCommand("select descr from codetables where code=@code and wtable=@wtable", conCR)
+        sqlCommand.Parameters.AddWithValue("@code", WhichCode)
+        sqlCommand.Parameters.AddWithValue("@wtable", WhichTable)
+        Dim sdrCode As SqlDataReader = sqlCommand.ExecuteReader()
+        If sdrCode.Read() Then RetVal = FN(sdrCode, "descr")
+        sdrCode.Close()
+        Return RetVal
+    End Function
+
     Friend Function AllNumeric(ByVal xString As String) As String
         Dim RetVal As String = ""
         If Len(Trim(xString)) > 0 Then

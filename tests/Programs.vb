@@ -1,0 +1,56 @@
+Imports System.IO
+
+''' <summary>
+''' Runs the built programs as their users do: under Mono, from a copy of their output folder so
+''' that each test has its own Logs folder, and with their own registry folder.
+''' </summary>
+Public Class ProgramRun
+    Public ReadOnly Folder As String
+    Public ReadOnly RegistryFolder As String
+
+    Public Sub New(ByVal ProjectFolder As String, ByVal Optional RegistryFolder As String = Nothing)
+        Folder = Path.Combine(Path.GetTempPath(), "crrun_" & Guid.NewGuid().ToString("N"))
+        Dim output As String = Path.Combine(SolutionRoot(), ProjectFolder, "src", "bin", BuildConfiguration(), "net48")
+        Directory.CreateDirectory(Folder)
+        For Each f As String In Directory.GetFiles(output)
+            File.Copy(f, Path.Combine(Folder, Path.GetFileName(f)))
+        Next
+        Me.RegistryFolder = If(RegistryFolder, Path.Combine(Folder, "registry"))
+        Directory.CreateDirectory(Me.RegistryFolder)
+    End Sub
+
+    Public Shared Function SolutionRoot() As String
+        Dim dir As String = AppDomain.CurrentDomain.BaseDirectory
+        Do Until File.Exists(Path.Combine(dir, "SageToCyraNorRemote.slnx"))
+            dir = Path.GetDirectoryName(dir.TrimEnd("/"c))
+        Loop
+        Return dir
+    End Function
+
+    Private Shared Function BuildConfiguration() As String
+        Return New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory).Parent.Name
+    End Function
+
+    ''' <summary>Starts the exe under Mono with this run's registry and returns the process.</summary>
+    Public Function Start(ByVal ExeName As String, ByVal Optional Display As String = Nothing) As Process
+        Dim info As New ProcessStartInfo("mono", """" & Path.Combine(Folder, ExeName) & """")
+        info.UseShellExecute = False
+        info.WorkingDirectory = Folder
+        info.RedirectStandardOutput = True
+        info.RedirectStandardError = True
+        info.EnvironmentVariables("MONO_IOMAP") = "all"
+        info.EnvironmentVariables("MONO_REGISTRY_PATH") = RegistryFolder
+        If Display IsNot Nothing Then info.EnvironmentVariables("DISPLAY") = Display
+        Return Process.Start(info)
+    End Function
+
+    ''' <summary>Runs the exe to its end and returns the day's log it wrote.</summary>
+    Public Function Run(ByVal ExeName As String, ByVal LogPrefix As String) As String
+        Dim p As Process = Start(ExeName)
+        Dim err As String = p.StandardError.ReadToEnd() & p.StandardOutput.ReadToEnd()
+        Assert.True(p.WaitForExit(120000), "the program did not end")
+        Dim logFile As String = Path.Combine(Folder, "Logs", LogPrefix & Today.ToString("yyyyMMdd") & ".txt")
+        Assert.True(File.Exists(logFile), "no log; the program wrote: " & err)
+        Return File.ReadAllText(logFile)
+    End Function
+End Class
