@@ -31,6 +31,16 @@ Public Class ProgramRun
         Return New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory).Parent.Name
     End Function
 
+    ''' <summary>
+    ''' Writes a key under HKEY_LOCAL_MACHINE (e.g. "SOFTWARE\CydeVo\SageToCyraNorRemote") as Mono's
+    ''' registry keeps it: a folder a key, lower-case, with the values in values.xml.
+    ''' </summary>
+    Public Sub SetKey(ByVal KeyPath As String, ByVal Values As Dictionary(Of String, String))
+        Dim folder As String = Path.Combine({RegistryFolder, "LocalMachine"}.Concat(KeyPath.ToLowerInvariant().Split("\"c)).ToArray())
+        Directory.CreateDirectory(folder)
+        File.WriteAllText(Path.Combine(folder, "values.xml"), "<values>" & String.Concat(Values.Select(Function(v) "<value name=""" & Security.SecurityElement.Escape(v.Key) & """ type=""string"">" & Security.SecurityElement.Escape(v.Value) & "</value>")) & "</values>")
+    End Sub
+
     ''' <summary>Starts the exe under Mono with this run's registry and returns the process.</summary>
     Public Function Start(ByVal ExeName As String, ByVal Optional Display As String = Nothing) As Process
         Dim info As New ProcessStartInfo("mono", """" & Path.Combine(Folder, ExeName) & """")
@@ -42,6 +52,14 @@ Public Class ProgramRun
         info.EnvironmentVariables("MONO_REGISTRY_PATH") = RegistryFolder
         If Display IsNot Nothing Then info.EnvironmentVariables("DISPLAY") = Display
         Return Process.Start(info)
+    End Function
+
+    ''' <summary>The part of a log that one connection wrote, up to the next connection's.</summary>
+    Public Shared Function Section(ByVal Log As String, ByVal Connection As String) As String
+        Dim start As Integer = Log.IndexOf("Connection: " & Connection & vbLf)
+        Assert.True(start >= 0, "no connection " & Connection & " in " & Log)
+        Dim finish As Integer = Log.IndexOf("Connection: ", start + 1)
+        Return If(finish < 0, Log.Substring(start), Log.Substring(start, finish - start))
     End Function
 
     ''' <summary>Runs the exe to its end and returns the day's log it wrote.</summary>

@@ -86,7 +86,7 @@ Module Module1
                         blnInitialized = False
                     Else
                         WS = RegistryKey32.GetValue("URL")
-                        Auth = RegistryKey32.GetValue("auth")
+                        Auth = RegistryKey32.GetValue("Auth")
                         _SMTPServer = RegistryKey32.GetValue("SMTPServer")
                         _SMTPPort = RegistryKey32.GetValue("SMTPPort")
                         _SMTPFrom = RegistryKey32.GetValue("FromEmail")
@@ -101,7 +101,7 @@ Module Module1
                 Else
 
                     WS = RegistryKey.GetValue("URL")
-                    Auth = RegistryKey.GetValue("auth")
+                    Auth = RegistryKey.GetValue("Auth")
                     _SMTPServer = RegistryKey.GetValue("SMTPServer")
                     _SMTPPort = RegistryKey.GetValue("SMTPPort")
                     _SMTPFrom = RegistryKey.GetValue("FromEmail")
@@ -236,8 +236,9 @@ Module Module1
         RegistryKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\CydeVo", True)
         If RegistryKey Is Nothing Then
             RegistryKey32 = Registry.LocalMachine.OpenSubKey("SOFTWARE\Wow6432Node\CydeVo", True)
+            If RegistryKey32 Is Nothing Then Exit Sub
             For Each keyName As String In RegistryKey32.GetSubKeyNames
-                If keyName.StartsWith("SageToCyraNorRemote_") Then
+                If keyName.StartsWith("SageToCyraNorRemote_", StringComparison.OrdinalIgnoreCase) Then
                     ' The name is everything after the first underscore, so it may itself contain
                     ' underscores. For example, "SageToCyraNorRemote_West_2" gives
                     ' "West_2", which Main appends back as "_West_2".
@@ -246,7 +247,7 @@ Module Module1
             Next
         Else
             For Each keyName As String In RegistryKey.GetSubKeyNames
-                If keyName.StartsWith("SageToCyraNorRemote_") Then
+                If keyName.StartsWith("SageToCyraNorRemote_", StringComparison.OrdinalIgnoreCase) Then
                     Connections.Add(keyName.Substring(keyName.IndexOf("_") + 1))
                 End If
             Next

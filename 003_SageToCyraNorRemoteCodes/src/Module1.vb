@@ -91,7 +91,7 @@ Module Module1
                         Return
                     Else
                         CRLocation = oldkey.GetValue("URL")
-                        CRAuth = oldkey.GetValue("auth")
+                        CRAuth = oldkey.GetValue("Auth")
                         SMTPServer = oldkey.GetValue("SMTPServer")
                         SMTPPort = oldkey.GetValue("SMTPPort")
                         SMTPFrom = oldkey.GetValue("FromEmail")
@@ -99,13 +99,13 @@ Module Module1
                         CRLocationType = oldkey.GetValue("CRLocation")
                         AbraConstr = "Server=" + oldkey.GetValue("Server") + ";UID=" + oldkey.GetValue("UserID") + ";PWD=" + oldkey.GetValue("Pwd") + ";Database=" + oldkey.GetValue("Database") + ";Pooling=true"
                         CRConstr = "Server=" + oldkey.GetValue("ServerCR") + ";UID=" + oldkey.GetValue("UserIDCR") + ";PWD=" + oldkey.GetValue("PwdCR") + ";Database=" + oldkey.GetValue("DatabaseCR") + ";Pooling=true"
-                        fEmploymentTypes = oldkey.GetValue("employmenttypes")
-                        fOrgLevel1 = oldkey.GetValue("orglevel1")
-                        fOrgLevel2 = oldkey.GetValue("orglevel2")
-                        fOrgLevel3 = oldkey.GetValue("orglevel3")
-                        fOrgLevel4 = oldkey.GetValue("orglevel4")
-                        fOrgLevel5 = oldkey.GetValue("orglevel5")
-                        fFunctionalTitle = oldkey.GetValue("functionaltitle")
+                        fEmploymentTypes = oldkey.GetValue("EmploymentTypes")
+                        fOrgLevel1 = oldkey.GetValue("OrgLevel1")
+                        fOrgLevel2 = oldkey.GetValue("OrgLevel2")
+                        fOrgLevel3 = oldkey.GetValue("OrgLevel3")
+                        fOrgLevel4 = oldkey.GetValue("OrgLevel4")
+                        fOrgLevel5 = oldkey.GetValue("OrgLevel5")
+                        fFunctionalTitle = oldkey.GetValue("FunctionalTitle")
                         fSkillCodes = oldkey.GetValue("SkillCodes")
                         fSchoolCodes = oldkey.GetValue("SchoolCodes")
                         fDegreeCodes = oldkey.GetValue("DegreeCodes")
@@ -114,7 +114,7 @@ Module Module1
 
                 Else
                     CRLocation = key.GetValue("URL")
-                    CRAuth = key.GetValue("auth")
+                    CRAuth = key.GetValue("Auth")
                     ' SMTP settings are overwritten for each connection, so the email sent at the
                     ' end uses those of the last connection processed.
                     SMTPServer = key.GetValue("SMTPServer")
@@ -126,14 +126,14 @@ Module Module1
                     AbraConstr = "Server=" + key.GetValue("Server") + ";UID=" + key.GetValue("UserID") + ";PWD=" + key.GetValue("Pwd") + ";Database=" + key.GetValue("Database") + ";Pooling=true"
                     CRConstr = "Server=" + key.GetValue("ServerCR") + ";UID=" + key.GetValue("UserIDCR") + ";PWD=" + key.GetValue("PwdCR") + ";Database=" + key.GetValue("DatabaseCR") + ";Pooling=true"
 
-                    fEmploymentTypes = key.GetValue("employmenttypes")
-                    fOrgLevel1 = key.GetValue("orglevel1")
-                    fOrgLevel2 = key.GetValue("orglevel2")
-                    fOrgLevel3 = key.GetValue("orglevel3")
-                    fOrgLevel4 = key.GetValue("orglevel4")
-                    fOrgLevel5 = key.GetValue("orglevel5")
-                    ' Registry value names are not case sensitive, so this reads the same value as
-                    ' "functionaltitle" in the old-key branch.
+                    fEmploymentTypes = key.GetValue("EmploymentTypes")
+                    fOrgLevel1 = key.GetValue("OrgLevel1")
+                    fOrgLevel2 = key.GetValue("OrgLevel2")
+                    fOrgLevel3 = key.GetValue("OrgLevel3")
+                    fOrgLevel4 = key.GetValue("OrgLevel4")
+                    fOrgLevel5 = key.GetValue("OrgLevel5")
+                    ' The value names are those that SageToCyraNorRemoteSetup writes; Mono's registry
+                    ' matches them with case.
                     fFunctionalTitle = key.GetValue("FunctionalTitle")
                     fSkillCodes = key.GetValue("SkillCodes")
                     fSchoolCodes = key.GetValue("SchoolCodes")
@@ -268,7 +268,7 @@ Module Module1
 
             If salesaladkey IsNot Nothing Then
                 For Each subKeyName In salesaladkey.GetSubKeyNames
-                    If subKeyName.StartsWith("SageToCyraNorRemote_") Then
+                    If subKeyName.StartsWith("SageToCyraNorRemote_", StringComparison.OrdinalIgnoreCase) Then
                         ' The name after the first underscore becomes the connection name. For
                         ' example, subkey "SageToCyraNorRemote_East_2" gives "East_2", and
                         ' Main rebuilds the same subkey name from it.
@@ -278,7 +278,7 @@ Module Module1
             End If
         Else
             For Each subKeyName In salesaladkey.GetSubKeyNames
-                If subKeyName.StartsWith("SageToCyraNorRemote_") Then
+                If subKeyName.StartsWith("SageToCyraNorRemote_", StringComparison.OrdinalIgnoreCase) Then
                     Connections.Add(subKeyName.Substring(subKeyName.IndexOf("_") + 1))
                 End If
             Next
