@@ -8,8 +8,8 @@ Public Class frmAddConnection
 
     Private Sub btnCancel_Click(sender As System.Object, e As System.EventArgs) Handles btnCancel.Click
 
-        ' Disposes the active form, which is this dialog while its button is being clicked.
-        Form.ActiveForm.Dispose()
+        ' Disposes this dialog. Form.ActiveForm is Nothing under Mono once a message box has closed.
+        Me.Dispose()
 
     End Sub
 
@@ -115,7 +115,7 @@ Public Class frmAddConnection
 
         End If
 
-        Form.ActiveForm.Dispose()
+        Me.Dispose()
 
     End Sub
 
