@@ -97,8 +97,7 @@ Public Class CodesTests
             Dim mail As String = Assert.Single(env.Mail())
             Assert.Contains("Subject: Sage to CyraNor Sync - Codes", mail)
             Assert.Contains("filename=Log_Codes_" & Date.Today.ToString("yyyyMMdd") & ".txt", mail)
-            Dim attachment As String = mail.Substring(mail.IndexOf("filename=Log_Codes_")).Split({vbLf & vbLf}, StringSplitOptions.None)(1).Split("-"c)(0)
-            Assert.Equal(log.TrimEnd(), Text.Encoding.UTF8.GetString(Convert.FromBase64String(attachment)).TrimEnd())
+            Assert.Equal(log.TrimEnd(), StandIns.Attachment(mail, "Log_Codes_").TrimEnd())
         End Using
     End Sub
 

@@ -86,6 +86,12 @@ Public Class StandIns
         Return Directory.GetFiles(box).Select(Function(f) File.ReadAllText(f)).ToList()
     End Function
 
+    ''' <summary>The text of a message's attachment whose file name starts with this.</summary>
+    Public Shared Function Attachment(ByVal Message As String, ByVal FileName As String) As String
+        Dim base64 As String = Message.Substring(Message.IndexOf("filename=" & FileName)).Split({vbLf & vbLf}, StringSplitOptions.None)(1).Split("-"c)(0)
+        Return Text.Encoding.UTF8.GetString(Convert.FromBase64String(base64))
+    End Function
+
     ''' <summary>A connection's registry values pointing at these stand-ins.</summary>
     Public Function Connection(ByVal Location As String, ByVal Optional HR As String = "HR", ByVal Optional CR As String = "CR") As Dictionary(Of String, String)
         Return New Dictionary(Of String, String) From {

@@ -93,8 +93,7 @@ Public Class TermsTests
             Assert.Contains("Subject: Sage to CyraNor Sync - Terms", mail)
             Assert.Contains("To: hr@example.com", mail)
             Assert.Contains("filename=Log_Terms_" & Date.Today.ToString("yyyyMMdd") & ".txt", mail)
-            Dim attachment As String = mail.Substring(mail.IndexOf("filename=Log_Terms_")).Split({vbLf & vbLf}, StringSplitOptions.None)(1).Split("-"c)(0)
-            Assert.Equal(log.TrimEnd(), Text.Encoding.UTF8.GetString(Convert.FromBase64String(attachment)).TrimEnd())
+            Assert.Equal(log.TrimEnd(), StandIns.Attachment(mail, "Log_Terms_").TrimEnd())
         End Using
     End Sub
 
