@@ -48,7 +48,8 @@ Public Class StandIns
         info.UseShellExecute = False
         info.RedirectStandardOutput = True
         info.RedirectStandardError = True
-        Processes.Add(Process.Start(info))
+        Dim started As Process = Process.Start(info)
+        Processes.Add(started)
         Dim deadline As Date = Date.Now.AddSeconds(60)
         Do
             Try
@@ -56,6 +57,7 @@ Public Class StandIns
                     Return
                 End Using
             Catch ex As SocketException
+                If started.HasExited Then Throw New InvalidOperationException(Program & " " & Arguments & " ended: " & started.StandardError.ReadToEnd())
                 If Date.Now > deadline Then Throw New TimeoutException(Program & " " & Arguments & " did not start")
                 Threading.Thread.Sleep(100)
             End Try
