@@ -27,7 +27,7 @@ Public Class ProgramRun
         Return dir
     End Function
 
-    Private Shared Function BuildConfiguration() As String
+    Public Shared Function BuildConfiguration() As String
         Return New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory).Parent.Name
     End Function
 

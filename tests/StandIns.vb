@@ -23,7 +23,7 @@ Public Class StandIns
         For Each name As String In Databases
             Sql(name, File.ReadAllText(Path.Combine(ProgramRun.SolutionRoot(), "stubs", If(name.StartsWith("HR"), "hr.sql", "cr.sql"))))
         Next
-        Dim standIns As String = Path.Combine(ProgramRun.SolutionRoot(), "stubs", "CRStandIns", "bin", New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory).Parent.Name, "net10.0", "CRStandIns.dll")
+        Dim standIns As String = Path.Combine(ProgramRun.SolutionRoot(), "stubs", "CRStandIns", "bin", ProgramRun.BuildConfiguration(), "net10.0", "CRStandIns.dll")
         Start("dotnet", """" & standIns & """ sql --port " & SqlPort & " --data """ & Path.Combine(Folder, "data") & """ --user " & User & " --password " & Password, SqlPort)
         Start("dotnet", """" & standIns & """ web --url " & Url & " --db """ & Path.Combine(Folder, "data", Databases(1) & ".db") & """ --auth " & AuthKey, WebPort)
         Start("/usr/bin/python3", "-m aiosmtpd -n -l 127.0.0.1:" & SmtpPort & " -c aiosmtpd.handlers.Mailbox """ & Path.Combine(Folder, "mail") & """", SmtpPort)

@@ -144,25 +144,27 @@ Public Class WebServices
 
     ''' <summary>Runs SQL with name/value pairs as parameters and returns its first value, or Nothing.</summary>
     Private Shared Function Run(ByVal Database As SqliteConnection, ByVal Sql As String, ByVal ParamArray NamesAndValues As String()) As Object
-        Using command As SqliteCommand = Database.CreateCommand()
-            command.CommandText = Sql
-            For i As Integer = 0 To NamesAndValues.Length - 2 Step 2
-                command.Parameters.AddWithValue(NamesAndValues(i), NamesAndValues(i + 1))
-            Next
+        Using command As SqliteCommand = Prepare(Database, Sql, NamesAndValues)
             Dim value As Object = command.ExecuteScalar()
             Return If(IsDBNull(value), Nothing, value)
         End Using
+    End Function
+
+    ''' <summary>A command for the SQL with name/value pairs as its parameters.</summary>
+    Private Shared Function Prepare(ByVal Database As SqliteConnection, ByVal Sql As String, ByVal NamesAndValues As String()) As SqliteCommand
+        Dim command As SqliteCommand = Database.CreateCommand()
+        command.CommandText = Sql
+        For i As Integer = 0 To NamesAndValues.Length - 2 Step 2
+            command.Parameters.AddWithValue(NamesAndValues(i), NamesAndValues(i + 1))
+        Next
+        Return command
     End Function
 
     ''' <summary>The matching applicants as &lt;Applicants&gt;&lt;Applicant column="value" …/&gt;&lt;/Applicants&gt;.</summary>
     Private Shared Function ApplicantXml(ByVal Database As SqliteConnection, ByVal Where As String, ByVal ParamArray NamesAndValues As String()) As String
         Dim document As New XmlDocument
         Dim applicants As XmlElement = document.CreateElement("Applicants")
-        Using command As SqliteCommand = Database.CreateCommand()
-            command.CommandText = "select * from applicant where " & Where
-            For i As Integer = 0 To NamesAndValues.Length - 2 Step 2
-                command.Parameters.AddWithValue(NamesAndValues(i), NamesAndValues(i + 1))
-            Next
+        Using command As SqliteCommand = Prepare(Database, "select * from applicant where " & Where, NamesAndValues)
             Using reader As SqliteDataReader = command.ExecuteReader()
                 Do While reader.Read()
                     Dim applicant As XmlElement = document.CreateElement("Applicant")
