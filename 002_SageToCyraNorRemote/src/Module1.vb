@@ -119,11 +119,11 @@ Module Module1
                         ' UpdateRemote appends "CRApplicants.asmx" directly, so the base must end
                         ' in a slash. For example, "svc" becomes "svc/".
                         strLastChar = Right(WS, 1)
-                        If strLastChar <> "/" Then
+                        If strLastChar <> "/" And Len(Trim(WS)) > 0 Then
                             WS = WS & "/"
                         End If
 
-                        ' This check runs after the slash is appended.
+                        ' An empty URL gets no slash above, so this check still finds it empty.
                         If Len(Trim(WS)) <= 0 Then
                             objfile.WriteLine("Sage-to-CyraNor Integration not initiliazed. Please run SageToCyraNorRemoteSetup.exe in the root installation folder.")
                             blnInitialized = False
@@ -158,7 +158,7 @@ Module Module1
                         End Try
 
                         If blnInitialized Then
-                            If CRLocation = "LOCAL" Then
+                            If CRLocation <> "REMOTE" Then
                                 'Check CR Connection
                                 Dim conCR As New SqlConnection(CRConnection)
                                 Try
@@ -181,8 +181,7 @@ Module Module1
                                 objfile.WriteLine("Connected to Sage HRMS...")
 
                                 ' Any CRLocation other than the exact string "REMOTE" takes the
-                                ' direct-database path, including values that skipped the LOCAL
-                                ' connection test above.
+                                ' direct-database path, after the connection test above.
                                 If CRLocation = "REMOTE" Then
                                     'Update Employee Status and Information
                                     UpdateRemote(WS, Auth, _TermStatus, objfile, conAbra)
