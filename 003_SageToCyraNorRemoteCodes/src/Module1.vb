@@ -169,9 +169,9 @@ Module Module1
                     Exit Sub
                 End If
 
-                If CRLocationType = "LOCAL" Then
-                    ' This test runs only for exactly LOCAL, while any CRLocationType other than
-                    ' REMOTE still takes the direct SQL branch below.
+                If CRLocationType <> "REMOTE" Then
+                    ' Any CRLocationType other than REMOTE takes the direct SQL branch below, so
+                    ' it is tested here.
                     If Not TestCRConnection(CRConstr, fError) Then
                         Exit Sub
                     End If
@@ -395,6 +395,7 @@ Module Module1
 
                         Catch ex As System.Exception
                             fError.WriteLine("Error checking for duplicate in CyraNor " & CRCodeTable & " codes: " & vbCrLf & ex.ToString & vbCrLf & sqlCommand.CommandText & vbCrLf)
+                            DupeFound = True
                         End Try
 
 

@@ -171,7 +171,7 @@ Module mdlCommon
     Friend Function AllNumeric(ByVal xString As String) As String
         Dim RetVal As String = ""
         If Len(Trim(xString)) > 0 Then
-            For i As Integer = 1 To Len(Trim(xString))
+            For i As Integer = 1 To Len(xString)
                 If IsNumeric(Mid(xString, i, 1)) Then RetVal = RetVal & Mid(xString, i, 1)
             Next
         End If
@@ -215,9 +215,9 @@ Module mdlCommon
     Friend Function FixPhone(ByVal Phone As String) As String
         If Len(Trim(Phone)) > 0 Then
             If Len(Trim(Phone)) = 10 Then
-                FixPhone = "(" & Left(Phone, 3) & ") " & Mid(Phone, 4, 3) & "-" & Right(Phone, 4)
+                FixPhone = "(" & Left(Trim(Phone), 3) & ") " & Mid(Trim(Phone), 4, 3) & "-" & Right(Trim(Phone), 4)
             ElseIf Len(Trim(Phone)) = 7 Then
-                FixPhone = Left(Phone, 3) & "-" & Right(Phone, 4)
+                FixPhone = Left(Trim(Phone), 3) & "-" & Right(Trim(Phone), 4)
             Else
                 FixPhone = Phone
             End If
