@@ -35,6 +35,8 @@ Public Class frmAddConnection
         ' keys at once.
         If Not RegKey32 Is Nothing Or Not RegKey64 Is Nothing Then
             MessageBox.Show("A connection already exists with this name.", "Duplicate", MessageBoxButtons.OK)
+            If RegKey32 IsNot Nothing Then RegKey32.Close()
+            If RegKey64 IsNot Nothing Then RegKey64.Close()
             Exit Sub
         End If
 
@@ -74,6 +76,7 @@ Public Class frmAddConnection
             RegKey32.SetValue("DegreeCodes", "")
             RegKey32.SetValue("MajorCodes", "")
             RegKey32.SetValue("TermStatus", "")
+            RegKey32.Close()
 
         End If
 
@@ -112,6 +115,7 @@ Public Class frmAddConnection
             RegKey64.SetValue("DegreeCodes", "")
             RegKey64.SetValue("MajorCodes", "")
             RegKey64.SetValue("TermStatus", "")
+            RegKey64.Close()
 
         End If
 
