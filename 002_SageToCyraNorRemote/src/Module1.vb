@@ -15,8 +15,7 @@ Module Module1
         Dim objfile As StreamWriter
         ' There is one log per day. A second run on the same day deletes and replaces it (see
         ' below), so only the latest run's log is kept and mailed.
-        Dim _LogFileName As String = "Log_Terms_" & Today.ToString("yyyyMMdd").ToString & ".txt"
-        Dim blnHadError As Boolean = False
+        Dim _LogFileName As String = "Log_Terms_" & Today.ToString("yyyyMMdd") & ".txt"
         ' Logs are kept beside the executable, not in the working directory, so scheduled runs
         ' find the same folder.
         Dim _FilePath As String = IO.Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly.Location)
@@ -65,51 +64,51 @@ Module Module1
                 ' This is reset for every connection, so one connection's setup errors do not skip
                 ' the next one.
                 blnInitialized = True
-                Dim AppendedChar As String = ""
+                Dim KeySuffix As String = ""
                 If strCon.ToUpper = "DEFAULT" Then
-                    AppendedChar = ""
+                    KeySuffix = ""
                 Else
-                    AppendedChar = "_" & strCon
+                    KeySuffix = "_" & strCon
                 End If
                 objfile.WriteLine("----------------------------------------------------------------------------------------------------------------")
                 objfile.WriteLine("Connection: " & strCon)
                 objfile.WriteLine("----------------------------------------------------------------------------------------------------------------")
 
-                ' Despite the variable names, the Wow6432Node path is tried first and the native
-                ' path second. Both keys are opened with write access, so the process needs write
-                ' rights on the key even though it only reads values.
-                RegistryKey = Registry.LocalMachine.OpenSubKey(SageToCyraNorRegKey32 & AppendedChar, True)
-                If RegistryKey Is Nothing Then
-                    RegistryKey32 = Registry.LocalMachine.OpenSubKey(SageToCyraNorRegKey & AppendedChar, True)
-                    If RegistryKey32 Is Nothing Then
+                ' The Wow6432Node path is tried first and the native path second. Both keys are
+                ' opened with write access, so the process needs write rights on the key even though
+                ' it only reads values.
+                RegistryKey32 = Registry.LocalMachine.OpenSubKey(SageToCyraNorRegKey32 & KeySuffix, True)
+                If RegistryKey32 Is Nothing Then
+                    RegistryKey = Registry.LocalMachine.OpenSubKey(SageToCyraNorRegKey & KeySuffix, True)
+                    If RegistryKey Is Nothing Then
                         objfile.WriteLine("Sage-to-CyraNor Integration not initiliazed. Please run SageToCyraNorRemoteSetup.exe in the root installation folder.")
                         blnInitialized = False
                     Else
-                        WS = RegistryKey32.GetValue("URL")
-                        Auth = RegistryKey32.GetValue("Auth")
-                        _SMTPServer = RegistryKey32.GetValue("SMTPServer")
-                        _SMTPPort = RegistryKey32.GetValue("SMTPPort")
-                        _SMTPFrom = RegistryKey32.GetValue("FromEmail")
-                        _SMTPTo = RegistryKey32.GetValue("ToEmail")
-                        CRLocation = RegistryKey32.GetValue("CRLocation")
-                        _TermStatus = RegistryKey32.GetValue("TermStatus")
+                        WS = RegistryKey.GetValue("URL")
+                        Auth = RegistryKey.GetValue("Auth")
+                        _SMTPServer = RegistryKey.GetValue("SMTPServer")
+                        _SMTPPort = RegistryKey.GetValue("SMTPPort")
+                        _SMTPFrom = RegistryKey.GetValue("FromEmail")
+                        _SMTPTo = RegistryKey.GetValue("ToEmail")
+                        CRLocation = RegistryKey.GetValue("CRLocation")
+                        _TermStatus = RegistryKey.GetValue("TermStatus")
                         ' Pooling is on, so the test connection and the working connection to the
                         ' same server share a pool.
-                        strConnection = "Server=" + RegistryKey32.GetValue("Server") + ";UID=" + RegistryKey32.GetValue("UserID") + ";PWD=" + RegistryKey32.GetValue("Pwd") + ";Database=" + RegistryKey32.GetValue("Database") + ";Pooling=true"
-                        CRConnection = "Server=" + RegistryKey32.GetValue("ServerCR") + ";UID=" + RegistryKey32.GetValue("UserIDCR") + ";PWD=" + RegistryKey32.GetValue("PwdCR") + ";Database=" + RegistryKey32.GetValue("DatabaseCR") + ";Pooling=true"
+                        strConnection = "Server=" + RegistryKey.GetValue("Server") + ";UID=" + RegistryKey.GetValue("UserID") + ";PWD=" + RegistryKey.GetValue("Pwd") + ";Database=" + RegistryKey.GetValue("Database") + ";Pooling=true"
+                        CRConnection = "Server=" + RegistryKey.GetValue("ServerCR") + ";UID=" + RegistryKey.GetValue("UserIDCR") + ";PWD=" + RegistryKey.GetValue("PwdCR") + ";Database=" + RegistryKey.GetValue("DatabaseCR") + ";Pooling=true"
                     End If
                 Else
 
-                    WS = RegistryKey.GetValue("URL")
-                    Auth = RegistryKey.GetValue("Auth")
-                    _SMTPServer = RegistryKey.GetValue("SMTPServer")
-                    _SMTPPort = RegistryKey.GetValue("SMTPPort")
-                    _SMTPFrom = RegistryKey.GetValue("FromEmail")
-                    _SMTPTo = RegistryKey.GetValue("ToEmail")
-                    CRLocation = RegistryKey.GetValue("CRLocation")
-                    _TermStatus = RegistryKey.GetValue("TermStatus")
-                    strConnection = "Server=" + RegistryKey.GetValue("Server") + ";UID=" + RegistryKey.GetValue("UserID") + ";PWD=" + RegistryKey.GetValue("Pwd") + ";Database=" + RegistryKey.GetValue("Database") + ";Pooling=true"
-                    CRConnection = "Server=" + RegistryKey.GetValue("ServerCR") + ";UID=" + RegistryKey.GetValue("UserIDCR") + ";PWD=" + RegistryKey.GetValue("PwdCR") + ";Database=" + RegistryKey.GetValue("DatabaseCR") + ";Pooling=true"
+                    WS = RegistryKey32.GetValue("URL")
+                    Auth = RegistryKey32.GetValue("Auth")
+                    _SMTPServer = RegistryKey32.GetValue("SMTPServer")
+                    _SMTPPort = RegistryKey32.GetValue("SMTPPort")
+                    _SMTPFrom = RegistryKey32.GetValue("FromEmail")
+                    _SMTPTo = RegistryKey32.GetValue("ToEmail")
+                    CRLocation = RegistryKey32.GetValue("CRLocation")
+                    _TermStatus = RegistryKey32.GetValue("TermStatus")
+                    strConnection = "Server=" + RegistryKey32.GetValue("Server") + ";UID=" + RegistryKey32.GetValue("UserID") + ";PWD=" + RegistryKey32.GetValue("Pwd") + ";Database=" + RegistryKey32.GetValue("Database") + ";Pooling=true"
+                    CRConnection = "Server=" + RegistryKey32.GetValue("ServerCR") + ";UID=" + RegistryKey32.GetValue("UserIDCR") + ";PWD=" + RegistryKey32.GetValue("PwdCR") + ";Database=" + RegistryKey32.GetValue("DatabaseCR") + ";Pooling=true"
                 End If
 
                 If blnInitialized = True Then
@@ -390,7 +389,6 @@ Module Module1
     Private Sub UpdateRemote(ByVal _WS As String, ByVal _Auth As String, ByVal _TermStatus As String, ByRef fError As StreamWriter, ByRef conAbra As SqlConnection)
         Dim serviceAuth As New CRApplicants.CRApplicants
         serviceAuth.Url = _WS & "CRApplicants.asmx"
-        Dim service As New CRApplicants.CRApplicants
         Dim HadError As Boolean = False
         Dim Data As New DataSet
         Dim strSQL As String = "select p_empno, p_company, p_fname, p_lname, p_active, p_termdate, p_busphone, p_busext, p_hstreet1, " & _
@@ -497,7 +495,6 @@ Module Module1
             End If
         End If
 
-        service = Nothing
         serviceAuth = Nothing
     End Sub
 
