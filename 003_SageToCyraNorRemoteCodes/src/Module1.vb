@@ -12,7 +12,7 @@ Module Module1
     ''' web service (REMOTE) or by direct SQL, and then emails the day's log.
     ''' </summary>
     Sub Main()
-        Dim AbraConstr, CRConstr, CRLocationType, fileOK, fEmploymentTypes, fOrgLevel1, fOrgLevel2, fOrgLevel3, fOrgLevel4, fOrgLevel5, fFunctionalTitle, fSkillCodes, fSchoolCodes, fDegreeCodes, fMajorCodes As String
+        Dim AbraConstr, CRConstr, CRLocationType, LogFileName, fEmploymentTypes, fOrgLevel1, fOrgLevel2, fOrgLevel3, fOrgLevel4, fOrgLevel5, fFunctionalTitle, fSkillCodes, fSchoolCodes, fDegreeCodes, fMajorCodes As String
 
         Try
             If Not Directory.Exists(Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location) & "\Logs") Then
@@ -23,23 +23,22 @@ Module Module1
         End Try
 
 
-        Dim CRLocation As String = ""
+        Dim CRURL As String = ""
         Dim CRAuth As String = ""
         AbraConstr = ""
         CRConstr = ""
         CRLocationType = ""
 
-        fileOK = "Log_Codes_" & Today.ToString("yyyyMMdd").ToString & ".txt"
+        LogFileName = "Log_Codes_" & Today.ToString("yyyyMMdd") & ".txt"
 
-        Dim EmailTo As Boolean = False
         Dim SMTPFrom As String = ""
         Dim SMTPTo As String = ""
         Dim SMTPServer As String = ""
         Dim SMTPPort As String = ""
 
         ' A second run on the same day replaces that day's log rather than appending to it.
-        If File.Exists(Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location) & "\Logs\" & fileOK) Then File.Delete(Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location) & "\Logs\" & fileOK)
-        Dim fError As StreamWriter = File.CreateText(Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location) & "\Logs\" & fileOK) 'Log file for writing
+        If File.Exists(Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location) & "\Logs\" & LogFileName) Then File.Delete(Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location) & "\Logs\" & LogFileName)
+        Dim fError As StreamWriter = File.CreateText(Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location) & "\Logs\" & LogFileName) 'Log file for writing
         ' Each line reaches disk as it is written, so a run that stops early still leaves a
         ' readable log up to that point.
         fError.AutoFlush = True
@@ -50,39 +49,39 @@ Module Module1
         Dim CodeWatch As New Stopwatch
         CodeWatch.Start()
 
-        Dim CoCodes As New List(Of String)
+        Dim Connections As New List(Of String)
         ' "Default" is always processed first and reads the key with no suffix. A subkey suffixed
         ' "_Default" in any letter case would also map to that unsuffixed key and be processed
         ' twice.
-        CoCodes.Add("Default")
+        Connections.Add("Default")
 
-        PopConnections(CoCodes)
+        PopConnections(Connections)
 
-        If CoCodes.Count > 0 Then
+        If Connections.Count > 0 Then
 
-            For Each cocode In CoCodes
-                Dim sCoCode As String = ""
+            For Each strCon In Connections
+                Dim KeySuffix As String = ""
 
-                If cocode.ToUpper() = "DEFAULT" Then
+                If strCon.ToUpper() = "DEFAULT" Then
                     'do nothing
                 Else
-                    sCoCode = "_" & cocode
+                    KeySuffix = "_" & strCon
                 End If
 
                 fError.WriteLine("----------------------------------------------------------------------------------------------------------------")
-                fError.WriteLine("Connection: " & cocode)
+                fError.WriteLine("Connection: " & strCon)
                 fError.WriteLine("----------------------------------------------------------------------------------------------------------------")
 
                 Dim key As Microsoft.Win32.RegistryKey
                 ' The key is opened with write access, so the account running the job needs write
                 ' rights on it even though values are only read.
-                key = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Wow6432Node\CydeVo\SageToCyraNorRemote" & sCoCode, True)
+                key = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Wow6432Node\CydeVo\SageToCyraNorRemote" & KeySuffix, True)
 
                 Dim oldkey As Microsoft.Win32.RegistryKey
 
                 If key Is Nothing Then
                     'Look for old key
-                    oldkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\CydeVo\SageToCyraNorRemote" & sCoCode, True)
+                    oldkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\CydeVo\SageToCyraNorRemote" & KeySuffix, True)
 
                     If oldkey Is Nothing Then
                         fError.WriteLine("Sage-to-CyraNor Integration not initiliazed. Please run SageToCyraNorRemoteSetup.exe in the root installation folder.")
@@ -90,7 +89,7 @@ Module Module1
                         fError.Close()
                         Return
                     Else
-                        CRLocation = oldkey.GetValue("URL")
+                        CRURL = oldkey.GetValue("URL")
                         CRAuth = oldkey.GetValue("Auth")
                         SMTPServer = oldkey.GetValue("SMTPServer")
                         SMTPPort = oldkey.GetValue("SMTPPort")
@@ -113,7 +112,7 @@ Module Module1
                     End If
 
                 Else
-                    CRLocation = key.GetValue("URL")
+                    CRURL = key.GetValue("URL")
                     CRAuth = key.GetValue("Auth")
                     ' SMTP settings are overwritten for each connection, so the email sent at the
                     ' end uses those of the last connection processed.
@@ -148,13 +147,13 @@ Module Module1
                 If CRLocationType = "REMOTE" Then
                     ' A missing URL or auth value is only logged, and processing of this
                     ' connection continues.
-                    If Len(Trim(CRLocation)) <= 0 Then
+                    If Len(Trim(CRURL)) <= 0 Then
                         fError.WriteLine("Sage-to-CyraNor Integration not initiliazed. Please run SageToCyraNorRemoteSetup.exe in the root installation folder.")
                     End If
                     ' Guarantees the separator before the service file name. For example,
                     ' "site/app" becomes "site/app/" and the service URL becomes
                     ' "site/app/CRCodes.asmx".
-                    If Right(CRLocation, 1) <> "/" Then CRLocation = CRLocation + "/"
+                    If Right(CRURL, 1) <> "/" Then CRURL = CRURL + "/"
 
                     If Len(Trim(CRAuth)) <= 0 Then
                         fError.WriteLine("Sage-to-CyraNor Integration not initiliazed. Please run SageToCyraNorRemoteSetup.exe in the root installation folder.")
@@ -187,7 +186,7 @@ Module Module1
 
                     Dim wsCRCodes As New CRCodes.CRCodes
 
-                    wsCRCodes.Url = CRLocation & "CRCodes.asmx"
+                    wsCRCodes.Url = CRURL & "CRCodes.asmx"
 
                     ' Each table is copied only when its flag is exactly "Y"; a lowercase "y" or a
                     ' missing value skips it.
@@ -247,7 +246,7 @@ Module Module1
         fError.Close()
 
         'Send the log to the recipient
-        SendEmail(fileOK, SMTPFrom, SMTPTo, SMTPServer, SMTPPort)
+        SendEmail(LogFileName, SMTPFrom, SMTPTo, SMTPServer, SMTPPort)
 
         End
 
@@ -259,15 +258,15 @@ Module Module1
     ''' </summary>
     Private Sub PopConnections(ByRef Connections As List(Of String))
 
-        Dim salesaladkey As Microsoft.Win32.RegistryKey
+        Dim vendorKey As Microsoft.Win32.RegistryKey
         ' The non-Wow6432Node parent is tried first, and Wow6432Node is read only when it is
         ' absent. Main looks up each connection's own key in the opposite order.
-        salesaladkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\CydeVo", True)
-        If salesaladkey Is Nothing Then
-            salesaladkey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Wow6432Node\CydeVo", True)
+        vendorKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\CydeVo", True)
+        If vendorKey Is Nothing Then
+            vendorKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("SOFTWARE\Wow6432Node\CydeVo", True)
 
-            If salesaladkey IsNot Nothing Then
-                For Each subKeyName In salesaladkey.GetSubKeyNames
+            If vendorKey IsNot Nothing Then
+                For Each subKeyName In vendorKey.GetSubKeyNames
                     If subKeyName.StartsWith("SageToCyraNorRemote_", StringComparison.OrdinalIgnoreCase) Then
                         ' The name after the first underscore becomes the connection name. For
                         ' example, subkey "SageToCyraNorRemote_East_2" gives "East_2", and
@@ -277,7 +276,7 @@ Module Module1
                 Next
             End If
         Else
-            For Each subKeyName In salesaladkey.GetSubKeyNames
+            For Each subKeyName In vendorKey.GetSubKeyNames
                 If subKeyName.StartsWith("SageToCyraNorRemote_", StringComparison.OrdinalIgnoreCase) Then
                     Connections.Add(subKeyName.Substring(subKeyName.IndexOf("_") + 1))
                 End If
@@ -575,10 +574,10 @@ Module Module1
     ''' Creates or replaces the file at xPath so that it contains only xText.
     ''' </summary>
     Private Sub WriteFile(ByVal xPath As String, ByVal xText As String)
-        Dim fsStandOut As StreamWriter = File.CreateText(xPath)
-        fsStandOut.WriteLine(xText)
-        fsStandOut.Close()
-        fsStandOut = Nothing
+        Dim SW As StreamWriter = File.CreateText(xPath)
+        SW.WriteLine(xText)
+        SW.Close()
+        SW = Nothing
     End Sub
 
 End Module
