@@ -42,9 +42,7 @@ Module mdlCommon
     End Function
 
     Friend Function TU(ByVal WhichString As String) As String
-        Dim RetVal As String
-        RetVal = Trim(UCase(WhichString))
-        Return RetVal
+        Return Trim(UCase(WhichString))
     End Function
 
     ''' <summary>
