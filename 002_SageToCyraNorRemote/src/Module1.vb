@@ -289,7 +289,6 @@ Module Module1
                 For Each MainRow As DataRow In Data.Tables("Main").Rows
                     ' Per-row state is reset for each employee.
                     Dim blnHadErrorInner As Boolean = False
-                    Dim msg As String = ""
                     Dim ApplNum As String = ""
                     Dim strDate As String = ""
 
