@@ -354,9 +354,9 @@ Module Module1
         abraCommand = New SqlClient.SqlCommand("select code,fdesc,company from hrtables where ftable=@ftable and frule='N' and company='***'", conAbra)
         abraCommand.Parameters.AddWithValue("@ftable", AbraCodeTable)
         Try
-            Dim daEmp As New SqlClient.SqlDataAdapter
-            daEmp.SelectCommand = abraCommand
-            daEmp.Fill(dsCodes, "Main")
+            Dim daAbra As New SqlClient.SqlDataAdapter
+            daAbra.SelectCommand = abraCommand
+            daAbra.Fill(dsCodes, "Main")
         Catch ex As System.Exception
             fError.WriteLine("Error in reading Abra " & AbraCodeTable & " codes: " & vbCrLf & ex.ToString & vbCrLf & abraCommand.CommandText & vbCrLf)
             ErrOccurred = True
@@ -450,9 +450,9 @@ Module Module1
 
 
         Try
-            Dim daEmp As New SqlClient.SqlDataAdapter
-            daEmp.SelectCommand = abraCommand
-            daEmp.Fill(dsCodes, "Main")
+            Dim daAbra As New SqlClient.SqlDataAdapter
+            daAbra.SelectCommand = abraCommand
+            daAbra.Fill(dsCodes, "Main")
         Catch ex As System.Exception
             fError.WriteLine("Error in reading Abra " & AbraCodeTable & " codes: " & " / " & ex.ToString & " / " & abraCommand.CommandText)
             ErrOccurred = True
@@ -471,21 +471,21 @@ Module Module1
                             ' deactivate and add calls pass the raw code.
                             If TU(wsCodes.CodeExists(TU(FN(drCodes, "code")), CRCodeTable, Auth)) = "CODE FOUND." Then
                                 If Trim(FN(drCodes, "c1")) = "I" Then
-                                    Dim retval2 As String = wsCodes.DeactivateCode(FN(drCodes, "code"), CRCodeTable, Auth)
+                                    Dim retVal As String = wsCodes.DeactivateCode(FN(drCodes, "code"), CRCodeTable, Auth)
 
                                     ' Success is recognised only by the word "successfully" in the
                                     ' returned text; any other reply is logged as a failure.
-                                    If InStr(retval2, "successfully") > 0 Then
+                                    If InStr(retVal, "successfully") > 0 Then
                                         fError.WriteLine(CRCodeTable.ToString & " code deactivated: " & FN(drCodes, "code") & " / " & FN(drCodes, "fdesc"))
                                     Else
-                                        fError.WriteLine(CRCodeTable.ToString & " code deactivated failed: " & retval2 & ": " & FN(drCodes, "code") & " / " & FN(drCodes, "fdesc"))
+                                        fError.WriteLine(CRCodeTable.ToString & " code deactivated failed: " & retVal & ": " & FN(drCodes, "code") & " / " & FN(drCodes, "fdesc"))
                                     End If
                                 Else
-                                    Dim retval2 As String = wsCodes.EditCode(FN(drCodes, "code"), FN(drCodes, "fdesc"), CRCodeTable, Auth)
-                                    If InStr(retval2, "successfully") > 0 Then
+                                    Dim retVal As String = wsCodes.EditCode(FN(drCodes, "code"), FN(drCodes, "fdesc"), CRCodeTable, Auth)
+                                    If InStr(retVal, "successfully") > 0 Then
                                         fError.WriteLine(CRCodeTable.ToString & " code edited: " & FN(drCodes, "code") & " / " & FN(drCodes, "fdesc"))
                                     Else
-                                        fError.WriteLine(CRCodeTable.ToString & " code edit failed: " & retval2 & ": " & FN(drCodes, "code") & " / " & FN(drCodes, "fdesc"))
+                                        fError.WriteLine(CRCodeTable.ToString & " code edit failed: " & retVal & ": " & FN(drCodes, "code") & " / " & FN(drCodes, "fdesc"))
                                     End If
                                 End If
                             Else
@@ -502,8 +502,8 @@ Module Module1
                             End If
 
 
-                        Catch ex4 As Exception
-                            fError.WriteLine("Error transferring code: " & AbraCodeTable & " codes: " & " / " & FN(drCodes, "code") & " / " & ex4.ToString)
+                        Catch ex As Exception
+                            fError.WriteLine("Error transferring code: " & AbraCodeTable & " codes: " & " / " & FN(drCodes, "code") & " / " & ex.ToString)
                         End Try
                     End If
                 Next
@@ -535,12 +535,12 @@ Module Module1
 
                     ' Add a custom HTML view to the message.
 
-                    Dim view2 As AlternateView = _
+                    Dim HTMLView As AlternateView = _
                         AlternateView.CreateAlternateViewFromString( _
                         "The log for the latest successful Sage to CyraNor code sync is attached.", Nothing, System.Net.Mime.MediaTypeNames.Text.Html)
                     ' The body is supplied only as an HTML alternate view, and the log itself
                     ' travels as an attachment.
-                    msg.AlternateViews.Add(view2)
+                    msg.AlternateViews.Add(HTMLView)
 
                     ' Add an Attachment
                     Dim attachment As System.Net.Mail.Attachment
